@@ -159,8 +159,17 @@ Partial Public Class frmMain
         ' Commas are stripped here too, so "400,000.00" becomes "400000.00" and the field loses
         ' its group separators after the first press.
         txtField.Text = Regex.Replace(txtField.Text, "[^0-9\.\%]", "")
-        ' Only positive values are decreased. A value below 1, such as 0.50, goes to -0.50 and is
-        ' then reset to zero below.
+        ' A value below 1, such as 0.50, is reset to zero first: written as -0.50, it would lose its
+        ' minus sign to the tab's recalculation, which strips stray characters.
+        If Val(txtField.Text.Replace("%", "")) < 1 Then
+            If fAsPercent = True Then
+                txtField.Text = "0.00%"
+            Else
+                txtField.Text = "0.00"
+            End If
+        End If
+
+        ' Only positive values are decreased.
         If Val(txtField.Text.Replace("%", "")) > 0 Then
             If fAsPercent = True Then
                 ' P2 multiplies by 100, so the new value is divided by 100 first. For example,
@@ -168,14 +177,6 @@ Partial Public Class frmMain
                 txtField.Text = ((Val(txtField.Text.Replace("%", "")) - 1) / 100).ToString("P2")
             Else
                 txtField.Text = (Val(txtField.Text) - 1).ToString("N2")
-            End If
-        End If
-
-        If Val(txtField.Text.Replace("%", "")) < 0 Then
-            If fAsPercent = True Then
-                txtField.Text = "0.00%"
-            Else
-                txtField.Text = "0.00"
             End If
         End If
     End Sub

@@ -1032,7 +1032,7 @@ Partial Class frmMain
         Me.txtALeftover.ReadOnly = True
         Me.txtALeftover.Size = New System.Drawing.Size(111, 20)
         Me.txtALeftover.TabIndex = 23
-        Me.txtALeftover.Text = "20.59"
+        Me.txtALeftover.Text = "15.84"
         Me.txtALeftover.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'cmdReset

@@ -595,11 +595,10 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' End stops the process at once, so FormClosing does not fire and SaveSettings does not run on
-    ''' this path.
+    ''' Closing the form fires FormClosing, so SaveSettings runs on this path too.
     ''' </summary>
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
-        End
+        Me.Close()
     End Sub
 End Class
 

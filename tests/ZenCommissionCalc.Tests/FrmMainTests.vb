@@ -171,7 +171,8 @@ Public Class FrmMainTests
     Public Sub SaveRates_TickedBoxKeepsValuesForNextForm_UntickedDoesNot()
         Check().Checked = True
         Type("USalePrice", "250.00", "RCMSNPercent", "4.00%", "ACMSNStatic", "2.00")
-        f.Close()
+        Dim fileMenu As ToolStripMenuItem = CType(f.Controls.Find("MenuStrip1", True)(0), MenuStrip).Items("ToolStripMenuItem1")
+        fileMenu.DropDownItems("CloseToolStripMenuItem").PerformClick()
         f = New frmMain
         f.Show()
         Assert.True(Check().Checked)

@@ -87,7 +87,7 @@ Partial Class frmMain
         lblRSalePrice As System.Windows.Forms.Label
     Friend WithEvents _
         lblRCMSNPercent As System.Windows.Forms.Label
-    Friend WithEvents lblATotal As System.Windows.Forms.Label
+    Friend WithEvents lblRTotal As System.Windows.Forms.Label
     Friend WithEvents _
         lblRAgentShare As System.Windows.Forms.Label
     Friend WithEvents _
@@ -133,7 +133,7 @@ Partial Class frmMain
     Friend WithEvents _
         lblACMSNPercent As System.Windows.Forms.Label
     Friend WithEvents _
-        lbATotal As System.Windows.Forms.Label
+        lblATotal As System.Windows.Forms.Label
     Friend WithEvents _
         lblACMSNRate As System.Windows.Forms.Label
     Friend WithEvents _

@@ -41,7 +41,7 @@ Partial Class frmMain
         Me.txtRCMSNPercent = New System.Windows.Forms.TextBox
         Me.lblRSalePrice = New System.Windows.Forms.Label
         Me.lblRCMSNPercent = New System.Windows.Forms.Label
-        Me.lblATotal = New System.Windows.Forms.Label
+        Me.lblRTotal = New System.Windows.Forms.Label
         Me.lblRAgentShare = New System.Windows.Forms.Label
         Me.lblRCMSNStatic = New System.Windows.Forms.Label
         Me.txtRSalePrice = New System.Windows.Forms.TextBox
@@ -66,7 +66,7 @@ Partial Class frmMain
         Me.txtACMSNPercent = New System.Windows.Forms.TextBox
         Me.lblASalePrice = New System.Windows.Forms.Label
         Me.lblACMSNPercent = New System.Windows.Forms.Label
-        Me.lbATotal = New System.Windows.Forms.Label
+        Me.lblATotal = New System.Windows.Forms.Label
         Me.lblACMSNRate = New System.Windows.Forms.Label
         Me.lblACMSNStatic = New System.Windows.Forms.Label
         Me.txtASalePrice = New System.Windows.Forms.TextBox
@@ -427,7 +427,7 @@ Partial Class frmMain
         Me.TableLayoutPanel1.Controls.Add(Me.txtRCMSNPercent, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.lblRSalePrice, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.lblRCMSNPercent, 0, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.lblATotal, 0, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.lblRTotal, 0, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.lblRAgentShare, 0, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.lblRCMSNStatic, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.txtRSalePrice, 1, 0)
@@ -568,16 +568,16 @@ Partial Class frmMain
         Me.lblRCMSNPercent.TabIndex = 1
         Me.lblRCMSNPercent.Text = "Office Share"
         '
-        'lblATotal
+        'lblRTotal
         '
-        Me.lblATotal.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lblATotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblATotal.Location = New System.Drawing.Point(6, 131)
-        Me.lblATotal.Name = "lblATotal"
-        Me.lblATotal.Padding = New System.Windows.Forms.Padding(3)
-        Me.lblATotal.Size = New System.Drawing.Size(150, 33)
-        Me.lblATotal.TabIndex = 4
-        Me.lblATotal.Text = "Total Commission"
+        Me.lblRTotal.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblRTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRTotal.Location = New System.Drawing.Point(6, 131)
+        Me.lblRTotal.Name = "lblRTotal"
+        Me.lblRTotal.Padding = New System.Windows.Forms.Padding(3)
+        Me.lblRTotal.Size = New System.Drawing.Size(150, 33)
+        Me.lblRTotal.TabIndex = 4
+        Me.lblRTotal.Text = "Total Commission"
         '
         'lblRAgentShare
         '
@@ -733,7 +733,7 @@ Partial Class frmMain
         Me.TableLayoutPanel2.Controls.Add(Me.txtACMSNPercent, 1, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.lblASalePrice, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.lblACMSNPercent, 0, 1)
-        Me.TableLayoutPanel2.Controls.Add(Me.lbATotal, 0, 4)
+        Me.TableLayoutPanel2.Controls.Add(Me.lblATotal, 0, 4)
         Me.TableLayoutPanel2.Controls.Add(Me.lblACMSNRate, 0, 3)
         Me.TableLayoutPanel2.Controls.Add(Me.lblACMSNStatic, 0, 2)
         Me.TableLayoutPanel2.Controls.Add(Me.txtASalePrice, 1, 0)
@@ -890,16 +890,16 @@ Partial Class frmMain
         Me.lblACMSNPercent.TabIndex = 1
         Me.lblACMSNPercent.Text = "Processor Rate [Percent]"
         '
-        'lbATotal
+        'lblATotal
         '
-        Me.lbATotal.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lbATotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbATotal.Location = New System.Drawing.Point(6, 115)
-        Me.lbATotal.Name = "lbATotal"
-        Me.lbATotal.Padding = New System.Windows.Forms.Padding(3)
-        Me.lbATotal.Size = New System.Drawing.Size(150, 28)
-        Me.lbATotal.TabIndex = 4
-        Me.lbATotal.Text = "Agent Commission"
+        Me.lblATotal.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblATotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblATotal.Location = New System.Drawing.Point(6, 115)
+        Me.lblATotal.Name = "lblATotal"
+        Me.lblATotal.Padding = New System.Windows.Forms.Padding(3)
+        Me.lblATotal.Size = New System.Drawing.Size(150, 28)
+        Me.lblATotal.TabIndex = 4
+        Me.lblATotal.Text = "Agent Commission"
         '
         'lblACMSNRate
         '

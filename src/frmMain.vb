@@ -186,17 +186,17 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub IncrementField(ByRef txtField As TextBox, Optional ByVal fAsPercent As Boolean = False, Optional ByVal fLimit100 As Boolean = False)
 
-        Dim p_b As Boolean
+        Dim fAtLimit As Boolean
 
         txtField.Text = Regex.Replace(txtField.Text, "[^0-9\.\%]", "")
 
         ' With the cap on, a value of 100 or more is set to exactly 100 instead of being
         ' incremented.
         If fLimit100 = True AndAlso Val(txtField.Text.Replace("%", "")) >= 100 Then
-            p_b = True
+            fAtLimit = True
         End If
 
-        If p_b = False Then
+        If fAtLimit = False Then
             If fAsPercent = True Then
                 txtField.Text = ((Val(txtField.Text.Replace("%", "")) + 1) / 100).ToString("P2")
             Else
@@ -429,7 +429,7 @@ Partial Public Class frmMain
         Call DecreaseField(Me.txtRCMSNPercent2, True)
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAC.Click
+    Private Sub btnAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAC.Click
         Call ClearField(Me.txtASalePrice)
     End Sub
 
@@ -441,7 +441,7 @@ Partial Public Class frmMain
         Call DecreaseField(Me.txtASalePrice)
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAC2.Click
+    Private Sub btnAC2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAC2.Click
         Call ClearField(Me.txtACMSNPercent, True)
     End Sub
 
@@ -597,7 +597,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Closing the form fires FormClosing, so SaveSettings runs on this path too.
     ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 End Class
